@@ -1,0 +1,143 @@
+Partial Class rpt_CompanyUserCmb9
+    ''' <summary>
+    ''' Required method for telerik Reporting designer support - 
+    ''' do not change
+    ''' the contents of this method with the code editor.
+    ''' </summary>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rpt_CompanyUserCmb9))
+        Dim group1 As Telerik.Reporting.Group = New Telerik.Reporting.Group()
+        Dim reportParameter1 As Telerik.Reporting.ReportParameter = New Telerik.Reporting.ReportParameter()
+        Dim styleRule1 As Telerik.Reporting.Drawing.StyleRule = New Telerik.Reporting.Drawing.StyleRule()
+        Me.groupFooterSection = New Telerik.Reporting.GroupFooterSection()
+        Me.groupHeaderSection = New Telerik.Reporting.GroupHeaderSection()
+        Me.lbl_Code = New Telerik.Reporting.TextBox()
+        Me.lbl_Cmb9NameT = New Telerik.Reporting.TextBox()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection()
+        Me.detail = New Telerik.Reporting.DetailSection()
+        Me.CheckBox1 = New Telerik.Reporting.CheckBox()
+        Me.txt_Cmb9NameT = New Telerik.Reporting.TextBox()
+        Me.txt_Cmb9Code = New Telerik.Reporting.TextBox()
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection()
+        Me.SqlDataSource1 = New Telerik.Reporting.SqlDataSource()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'groupFooterSection
+        '
+        Me.groupFooterSection.Height = Telerik.Reporting.Drawing.Unit.Inch(0.052083332091569901R)
+        Me.groupFooterSection.Name = "groupFooterSection"
+        '
+        'groupHeaderSection
+        '
+        Me.groupHeaderSection.Height = Telerik.Reporting.Drawing.Unit.Inch(0.2680063545703888R)
+        Me.groupHeaderSection.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.lbl_Code, Me.lbl_Cmb9NameT})
+        Me.groupHeaderSection.Name = "groupHeaderSection"
+        '
+        'lbl_Code
+        '
+        Me.lbl_Code.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.7620000839233398R), Telerik.Reporting.Drawing.Unit.Cm(0.10406951606273651R))
+        Me.lbl_Code.Name = "lbl_Code"
+        Me.lbl_Code.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.301999807357788R), Telerik.Reporting.Drawing.Unit.Cm(0.57666665315628052R))
+        Me.lbl_Code.Style.Font.Bold = True
+        Me.lbl_Code.Style.Font.Name = "BrowalliaUPC"
+        Me.lbl_Code.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12R)
+        Me.lbl_Code.Style.Font.Underline = True
+        Me.lbl_Code.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.lbl_Code.Value = "รหัส"
+        '
+        'lbl_Cmb9NameT
+        '
+        Me.lbl_Cmb9NameT.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(4.318000316619873R), Telerik.Reporting.Drawing.Unit.Cm(0.1040695384144783R))
+        Me.lbl_Cmb9NameT.Name = "lbl_Cmb9NameT"
+        Me.lbl_Cmb9NameT.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.128000259399414R), Telerik.Reporting.Drawing.Unit.Cm(0.57666665315628052R))
+        Me.lbl_Cmb9NameT.Style.Font.Bold = True
+        Me.lbl_Cmb9NameT.Style.Font.Name = "BrowalliaUPC"
+        Me.lbl_Cmb9NameT.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12R)
+        Me.lbl_Cmb9NameT.Style.Font.Underline = True
+        Me.lbl_Cmb9NameT.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.lbl_Cmb9NameT.Value = "CMB9"
+        '
+        'pageHeaderSection1
+        '
+        Me.pageHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Inch(0.052083328366279602R)
+        Me.pageHeaderSection1.Name = "pageHeaderSection1"
+        '
+        'detail
+        '
+        Me.detail.Height = Telerik.Reporting.Drawing.Unit.Inch(0.24534471333026886R)
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.CheckBox1, Me.txt_Cmb9NameT, Me.txt_Cmb9Code})
+        Me.detail.Name = "detail"
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Inch(5R), Telerik.Reporting.Drawing.Unit.Inch(0.018310546875R))
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Inch(0.3999999463558197R), Telerik.Reporting.Drawing.Unit.Cm(0.57666665315628052R))
+        Me.CheckBox1.Text = ""
+        Me.CheckBox1.Value = "= true"
+        '
+        'txt_Cmb9NameT
+        '
+        Me.txt_Cmb9NameT.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Inch(1.7000001668930054R), Telerik.Reporting.Drawing.Unit.Inch(0.018310546875R))
+        Me.txt_Cmb9NameT.Name = "txt_Cmb9NameT"
+        Me.txt_Cmb9NameT.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.128000259399414R), Telerik.Reporting.Drawing.Unit.Cm(0.57666665315628052R))
+        Me.txt_Cmb9NameT.Style.Font.Name = "BrowalliaUPC"
+        Me.txt_Cmb9NameT.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12R)
+        Me.txt_Cmb9NameT.Value = "= Fields.Cmb9NameT"
+        '
+        'txt_Cmb9Code
+        '
+        Me.txt_Cmb9Code.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Inch(0.30000007152557373R), Telerik.Reporting.Drawing.Unit.Inch(0.018310546875R))
+        Me.txt_Cmb9Code.Name = "txt_Cmb9Code"
+        Me.txt_Cmb9Code.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.301999807357788R), Telerik.Reporting.Drawing.Unit.Cm(0.57666665315628052R))
+        Me.txt_Cmb9Code.Style.Font.Name = "BrowalliaUPC"
+        Me.txt_Cmb9Code.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12R)
+        Me.txt_Cmb9Code.Value = "= Fields.Cmb9Code"
+        '
+        'pageFooterSection1
+        '
+        Me.pageFooterSection1.Height = Telerik.Reporting.Drawing.Unit.Inch(0.052083324640989304R)
+        Me.pageFooterSection1.Name = "pageFooterSection1"
+        '
+        'SqlDataSource1
+        '
+        Me.SqlDataSource1.ConnectionString = "Data Source=dbserver.example;Initial Catalog=Cyberhrmtest2;Persist Security Info=True;User" &
+    " ID=sa;Password=<password>"
+        Me.SqlDataSource1.Name = "SqlDataSource1"
+        Me.SqlDataSource1.Parameters.AddRange(New Telerik.Reporting.SqlDataSourceParameter() {New Telerik.Reporting.SqlDataSourceParameter("@Id_user", System.Data.DbType.String, "= Parameters.Id_user.Value")})
+        Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"
+        Me.SqlDataSource1.SelectCommand = resources.GetString("SqlDataSource1.SelectCommand")
+        '
+        'rpt_CompanyUserCmb9
+        '
+        Me.DataSource = Me.SqlDataSource1
+        group1.GroupFooter = Me.groupFooterSection
+        group1.GroupHeader = Me.groupHeaderSection
+        group1.Name = "group"
+        Me.Groups.AddRange(New Telerik.Reporting.Group() {group1})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rpt_Lang"
+        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Inch(1R), Telerik.Reporting.Drawing.Unit.Inch(1R), Telerik.Reporting.Drawing.Unit.Inch(1R), Telerik.Reporting.Drawing.Unit.Inch(1R))
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.Letter
+        reportParameter1.Name = "Id_user"
+        Me.ReportParameters.Add(reportParameter1)
+        styleRule1.Selectors.AddRange(New Telerik.Reporting.Drawing.ISelector() {New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.TextItemBase)), New Telerik.Reporting.Drawing.TypeSelector(GetType(Telerik.Reporting.HtmlTextBox))})
+        styleRule1.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(2R)
+        styleRule1.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2R)
+        Me.StyleSheet.AddRange(New Telerik.Reporting.Drawing.StyleRule() {styleRule1})
+        Me.Width = Telerik.Reporting.Drawing.Unit.Inch(5.5000004768371582R)
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents pageFooterSection1 As Telerik.Reporting.PageFooterSection
+    Friend WithEvents SqlDataSource1 As Telerik.Reporting.SqlDataSource
+    Friend WithEvents lbl_Code As Telerik.Reporting.TextBox
+    Friend WithEvents groupHeaderSection As Telerik.Reporting.GroupHeaderSection
+    Friend WithEvents groupFooterSection As Telerik.Reporting.GroupFooterSection
+    Friend WithEvents CheckBox1 As Telerik.Reporting.CheckBox
+    Friend WithEvents lbl_Cmb9NameT As Telerik.Reporting.TextBox
+    Friend WithEvents txt_Cmb9Code As Telerik.Reporting.TextBox
+    Friend WithEvents txt_Cmb9NameT As Telerik.Reporting.TextBox
+End Class
