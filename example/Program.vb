@@ -10,7 +10,7 @@ Imports Telerik.Reporting.Processing
 ''' makes from Schema.sql and Demo.sql where the file does not exist.
 ''' Usage: dotnet run --project example -- &lt;report class&gt; [&lt;ShowLang&gt;] [&lt;database file&gt;]
 ''' </summary>
-Module Program
+Public Module Program
     Function Main(args As String()) As Integer
         Dim reports = GetType(VELSANIA_Function).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Report))).OrderBy(Function(t) t.Name).ToList()
         Dim type = reports.FirstOrDefault(Function(t) args.Length > 0 AndAlso t.Name.Equals(args(0), StringComparison.OrdinalIgnoreCase))
