@@ -778,7 +778,7 @@ Partial Class rpt_CompanyAppoveTraining
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=dbhost.example;Initial Catalog=Cyberhrmtest2;User ID=<user>;Password=<password>"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.Cyberhrmtest2"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"
         Me.SqlDataSource1.SelectCommand = resources.GetString("SqlDataSource1.SelectCommand")

@@ -895,7 +895,7 @@ Public Class rpt_CompanyAppoveWork
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=dbserver.example;Initial Catalog=Cyberhrmtest2;User ID=sa;Password=<password>"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.Cyberhrmtest2"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"
         Me.SqlDataSource1.SelectCommand = resources.GetString("SqlDataSource1.SelectCommand")

@@ -115,8 +115,7 @@ Public Class rpt_CompanyUserCmb1
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=.;Initial Catalog=DBTG;Persist Security Info=True;User ID=sa;Passwor" & _
-    "d=YOUR_PASSWORD"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.DBTG"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         SqlDataSourceParameter1.DbType = System.Data.DbType.[String]
         SqlDataSourceParameter1.Name = "@Id_user"

@@ -101,8 +101,7 @@ Partial Class rpt_CompanyUserCmb9
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=dbserver.example;Initial Catalog=Cyberhrmtest2;Persist Security Info=True;User" &
-    " ID=sa;Password=<password>"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.Cyberhrmtest2"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.Parameters.AddRange(New Telerik.Reporting.SqlDataSourceParameter() {New Telerik.Reporting.SqlDataSourceParameter("@Id_user", System.Data.DbType.String, "= Parameters.Id_user.Value")})
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"

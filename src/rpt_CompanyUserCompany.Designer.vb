@@ -106,7 +106,7 @@ Partial Class rpt_CompanyUserCompany
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=.;Initial Catalog=DBTG;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.DBTG"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.Parameters.AddRange(New Telerik.Reporting.SqlDataSourceParameter() {New Telerik.Reporting.SqlDataSourceParameter("@Id_user", System.Data.DbType.[String], "= Parameters.Id_user.Value")})
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"

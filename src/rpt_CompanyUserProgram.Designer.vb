@@ -75,7 +75,7 @@ Partial Class rpt_CompanyUserProgram
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=db-server.example;Initial Catalog=Cyberhrmtest2;Persist Security Info=True;User ID=sa;Password=<password>"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.Cyberhrmtest2"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.Parameters.AddRange(New Telerik.Reporting.SqlDataSourceParameter() {New Telerik.Reporting.SqlDataSourceParameter("@ID_User", System.Data.DbType.String, "= Parameters.ID_User.Value")})
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"

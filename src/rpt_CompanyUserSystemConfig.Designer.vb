@@ -240,8 +240,7 @@ Partial Class rpt_CompanyUserSystemConfig
 		'
 		'SqlDataSource1
 		'
-		Me.SqlDataSource1.ConnectionString = "Data Source=dbserver.example;Initial Catalog=Cyberhrmtest2;Persist Security Info=True;User" &
-    " ID=sa;Password=<password>"
+		Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.Cyberhrmtest2"
 		Me.SqlDataSource1.Name = "SqlDataSource1"
 		Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"
 		Me.SqlDataSource1.SelectCommand = resources.GetString("SqlDataSource1.SelectCommand")

@@ -203,7 +203,7 @@ Partial Class rpt_CompanyUserSystemConfigPayroll
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=.;Initial Catalog=DBTG;Persist Security Info=True;User ID=sa;Password=<password>"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.DBTG"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.Parameters.AddRange(New Telerik.Reporting.SqlDataSourceParameter() {New Telerik.Reporting.SqlDataSourceParameter("@Id_user", System.Data.DbType.String, "= Parameters.Id_user.Value")})
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"

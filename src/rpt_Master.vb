@@ -329,8 +329,7 @@ Public Class rpt_Master
         '
         'SqlDataSource1
         '
-        Me.SqlDataSource1.ConnectionString = "Data Source=dbserver.example;Initial Catalog=Casino;Persist Security Info=True;User ID=sa;" &
-    "Password=<password>"
+        Me.SqlDataSource1.ConnectionString = "AllaDex.My.MySettings.Casino"
         Me.SqlDataSource1.Name = "SqlDataSource1"
         Me.SqlDataSource1.ProviderName = "System.Data.SqlClient"
         Me.SqlDataSource1.SelectCommand = "SELECT        Cmb1Code AS Code, Cmb1NameT AS NameT, Cmb1NameE AS NameE, '' AS " &

@@ -22,4 +22,13 @@ Public Class ExampleTests
 
         Assert.Equal(1, Program.Main({"rpt_Unknown"}))
     End Sub
+
+    <Fact>
+    Public Sub Every_report_names_its_designer_connection_by_setting_and_holds_no_database_login()
+        For Each type In GetType(VELSANIA_Function).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Telerik.Reporting.Report)))
+            Dim report As Object = Activator.CreateInstance(type)
+            Dim connection As String = report.DataSource.ConnectionString
+            Assert.True(connection.StartsWith("AllaDex.My.MySettings."), type.Name & ": " & connection)
+        Next
+    End Sub
 End Class
