@@ -92,7 +92,7 @@ Partial Public Class rpt_CompanyAppoveLeave
         For Each i As Telerik.Reporting.ReportItemBase In x.Items
             ' Only text boxes whose names start with "lbl" get translated. A failed lookup leaves
             ' the designer text in place.
-            If TypeOf (i) Is Telerik.Reporting.TextBox AndAlso DirectCast(i, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (i) Is Telerik.Reporting.TextBox AndAlso i.Name.ToLower.StartsWith("lbl") Then
                 Try
                     DirectCast(i, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(i, Telerik.Reporting.TextBox))
                 Catch ex As Exception

@@ -34,12 +34,11 @@ Partial Public Class rpt_CompanyAppoveOT
             groupFooterSection.PageBreak = Telerik.Reporting.PageBreak.After
         End If
 
-        Dim x As Integer = 0
         ' Index 0 starts as the Company_Code grouping. Each call drops the first grouping and
         ' appends GroupNameTree, so repeated calls keep two groupings but lose the earlier ones.
-        Groups(x).Groupings.RemoveAt(0)
-        Groups(x).Groupings.Add(GroupNameTree)
-        Groups(x).DocumentMapText = GroupNameTree
+        Groups(0).Groupings.RemoveAt(0)
+        Groups(0).Groupings.Add(GroupNameTree)
+        Groups(0).DocumentMapText = GroupNameTree
         Me.Txt_GroupCM1.Value = GroupNameTree
 
         ' Groups(1) is the groupcode group because of the order in Groups.AddRange.

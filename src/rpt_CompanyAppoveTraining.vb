@@ -80,7 +80,7 @@ Partial Public Class rpt_CompanyAppoveTraining
         For Each Irow As ReportItemBase In x.Items
             ' Only direct children whose name starts with "lbl" are relabelled. Data-bound boxes
             ' keep their field values.
-            If TypeOf Irow Is TextBox AndAlso CType(Irow, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf Irow Is TextBox AndAlso Irow.Name.ToLower.StartsWith("lbl") Then
                 Try
                     CType(Irow, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(Irow, Telerik.Reporting.TextBox))
                 Catch ex As Exception

@@ -106,7 +106,7 @@ Partial Public Class rpt_CompanyApproveWelfare
         For Each a As ReportItemBase In x.Items
             ' Only text boxes named "lbl…" get translated text. Data-bound boxes keep their field
             ' expressions.
-            If TypeOf a Is TextBox AndAlso DirectCast(a, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf a Is TextBox AndAlso a.Name.ToLower.StartsWith("lbl") Then
                 Try
                     DirectCast(a, TextBox).Value = ConfigReport.Label_Text(DirectCast(a, TextBox))
                 Catch ex As Exception

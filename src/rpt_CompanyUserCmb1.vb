@@ -172,7 +172,7 @@ Public Class rpt_CompanyUserCmb1
         For Each itm As Telerik.Reporting.ReportItemBase In x.Items
             ' Only direct-child text boxes whose name starts with lbl, in any case, are
             ' translated; the bound txt_ fields keep their values.
-            If TypeOf itm Is Telerik.Reporting.TextBox AndAlso DirectCast(itm, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf itm Is Telerik.Reporting.TextBox AndAlso itm.Name.ToLower.StartsWith("lbl") Then
                 Try
                     ' A failed lookup leaves the designed label text.
                     DirectCast(itm, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(itm, Telerik.Reporting.TextBox))

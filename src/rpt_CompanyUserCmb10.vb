@@ -39,7 +39,7 @@ Partial Public Class rpt_CompanyUserCmb10
 
     Private Sub SetLabel(x As Telerik.Reporting.ReportItemBase)
         For Each item As Telerik.Reporting.ReportItemBase In x.Items
-            If TypeOf (item) Is Telerik.Reporting.TextBox AndAlso CType(item, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") = True Then
+            If TypeOf (item) Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") = True Then
                 ' A failed lookup leaves the designer's text in place instead of stopping the
                 ' report.
                 Try

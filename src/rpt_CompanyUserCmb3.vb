@@ -29,7 +29,7 @@ Partial Public Class rpt_CompanyUserCmb3
         For Each e In x.Items
             ' Only text boxes named "lbl..." (any case) are translated; bound fields keep their
             ' values.
-            If TypeOf e Is Telerik.Reporting.TextBox AndAlso DirectCast(e, Telerik.Reporting.TextBox).Name.ToLower().StartsWith("lbl") Then
+            If TypeOf e Is Telerik.Reporting.TextBox AndAlso e.Name.ToLower().StartsWith("lbl") Then
                 Try
                     DirectCast(e, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(e)
                 Catch ex As Exception

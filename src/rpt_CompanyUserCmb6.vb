@@ -38,8 +38,7 @@ Public Class rpt_CompanyUserCmb6
             If TypeOf i Is Telerik.Reporting.TextBox AndAlso i.Name.ToLower.StartsWith("lbl") Then
                 ' A label whose lookup throws keeps its designer text.
                 Try
-                    Dim x2 As Telerik.Reporting.TextBox = i
-                    x2.Value = ConfigReport.Label_Text(x2)
+                    CType(i, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(i, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try

@@ -34,7 +34,7 @@ Public Class rpt_CompanyUserCmb7
         For Each itm In x.Items
             ' Only textboxes named "lbl…" are translated, and a failed lookup keeps the designer
             ' caption.
-            If TypeOf (itm) Is TextBox AndAlso DirectCast(itm, ReportItemBase).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (itm) Is TextBox AndAlso itm.Name.ToLower.StartsWith("lbl") Then
                 Try
                     CType(itm, TextBox).Value = ConfigReport.Label_Text(itm)
                 Catch ex As Exception

@@ -34,7 +34,7 @@ Public Partial Class rpt_CompanyUserCmb9
 
     Private Sub SetLabel(x As ReportItemBase)
         For Each a In x.Items
-            If TypeOf a Is Telerik.Reporting.TextBox AndAlso CType(a, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf a Is Telerik.Reporting.TextBox AndAlso a.Name.ToLower.StartsWith("lbl") Then
                 Try
                     CType(a, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(a, Telerik.Reporting.TextBox))
                 Catch ex As Exception

@@ -34,7 +34,7 @@ Partial Public Class rpt_CompanyUserCompany
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
         For Each Item In x.Items
             ' Only text boxes named "lbl…" are relabelled; data fields stay bound.
-            If TypeOf (Item) Is TextBox AndAlso CType(Item, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (Item) Is TextBox AndAlso Item.Name.ToLower.StartsWith("lbl") Then
                 Try
                     ' A failed lookup keeps the designer caption.
                     CType(Item, TextBox).Value = ConfigReport.Label_Text(CType(Item, TextBox))

@@ -33,7 +33,7 @@ Partial Public Class rpt_CompanyUserEmployee
         For Each reportItem As Telerik.Reporting.ReportItemBase In x.Items
             ' Only text boxes named "lbl..." are relabeled; a failed lookup keeps the designer's
             ' Thai text.
-            If TypeOf reportItem Is TextBox AndAlso (CType(reportItem, TextBox)).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf reportItem Is TextBox AndAlso reportItem.Name.ToLower.StartsWith("lbl") Then
                 Try
                     CType(reportItem, TextBox).Value = ConfigReport.Label_Text(CType(reportItem, TextBox))
                 Catch ex As Exception

@@ -37,7 +37,7 @@ Partial Public Class rpt_CompanyUserHUser
     ''' </summary>
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
         For Each xc In x.Items
-            If TypeOf xc Is Telerik.Reporting.TextBox AndAlso CType(xc, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf xc Is Telerik.Reporting.TextBox AndAlso xc.Name.ToLower.StartsWith("lbl") Then
                 Try
                     CType(xc, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(xc, Telerik.Reporting.TextBox))
                 Catch ex As Exception

@@ -170,7 +170,7 @@ Public Class rpt_CompanyUserLevelSee
         For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only text boxes whose names start with "lbl", in any case, are translated. Bound
             ' fields such as txt_LevelCode keep their expressions.
-            If TypeOf item Is Telerik.Reporting.TextBox AndAlso CType(item, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
                     ' If the lookup throws, the label keeps its designed caption.
                     CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))

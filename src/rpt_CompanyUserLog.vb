@@ -114,7 +114,7 @@ Public Class rpt_CompanyUserLog
         For Each MyItem As ReportItemBase In x.Items
             ' Only items whose names start with lbl are relabelled. The txt_ and Txt_ boxes keep
             ' their bound values.
-            If TypeOf MyItem Is TextBox AndAlso DirectCast(MyItem, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf MyItem Is TextBox AndAlso MyItem.Name.ToLower.StartsWith("lbl") Then
                 Try
                     DirectCast(MyItem, TextBox).Value = ConfigReport.Label_Text(DirectCast(MyItem, TextBox))
                 Catch ex As Exception
@@ -396,7 +396,7 @@ Public Class rpt_CompanyUserLog
         Me.pic_Logo.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.Stretch
         Me.pic_Logo.Style.BackgroundImage.MimeType = ""
         Me.pic_Logo.Style.Visible = False
-        Me.pic_Logo.Value = CType(resources.GetObject("pic_Logo.Value"), Object)
+        Me.pic_Logo.Value = resources.GetObject("pic_Logo.Value")
         '
         'detail
         '

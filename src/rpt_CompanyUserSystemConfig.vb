@@ -22,7 +22,7 @@ Partial Public Class rpt_CompanyUserSystemConfig
         For Each y As ReportItemBase In x.Items
             ' Only TextBoxes whose names start with "lbl" are relabelled. If Label_Text fails, the
             ' designer text is kept.
-            If TypeOf y Is TextBox AndAlso CType(y, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf y Is TextBox AndAlso y.Name.ToLower.StartsWith("lbl") Then
                 Try
                     CType(y, TextBox).Value = ConfigReport.Label_Text(CType(y, TextBox))
                 Catch ex As Exception

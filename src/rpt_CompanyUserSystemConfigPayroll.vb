@@ -28,7 +28,7 @@ Partial Public Class rpt_CompanyUserSystemConfigPayroll
             If TypeOf (item) Is Telerik.Reporting.TextBox Then
                 ' Only headings named "lbl", in any case, are translated; txt_ boxes keep their
                 ' field bindings.
-                If CType(item, Telerik.Reporting.TextBox).Name.ToLower().StartsWith("lbl") Then
+                If item.Name.ToLower().StartsWith("lbl") Then
                     Try
                         CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                     Catch e As Exception

@@ -24,7 +24,7 @@ Public Class rpt_CompanyUserSystemConfigPayrollReport
         For Each c As Telerik.Reporting.ReportItemBase In x.Items
             ' Only direct children named "lbl…" are relabelled; nested items are not visited. If
             ' Label_Text throws, the designer text stays.
-            If TypeOf c Is Telerik.Reporting.TextBox AndAlso DirectCast(c, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") = True Then
+            If TypeOf c Is Telerik.Reporting.TextBox AndAlso c.Name.ToLower.StartsWith("lbl") = True Then
                 Try
                     DirectCast(c, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(c, Telerik.Reporting.TextBox))
                 Catch ex As Exception

@@ -27,7 +27,7 @@ Partial Public Class rpt_CompanyUserSystemConfigPerson
 
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
         For Each tb In x.Items
-            If TypeOf (tb) Is Telerik.Reporting.TextBox AndAlso CType(tb, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (tb) Is Telerik.Reporting.TextBox AndAlso tb.Name.ToLower.StartsWith("lbl") Then
                 ' A failed lookup keeps the designer text.
                 Try
                     CType(tb, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(tb)

@@ -241,7 +241,7 @@ Public Class rpt_CompanyUserSystemConfigTimeReport
         For Each item As ReportItemBase In x.Items
             ' Only text boxes named with a "lbl" prefix, in any case, are relabeled; "txt" fields
             ' keep their data bindings.
-            If TypeOf (item) Is TextBox AndAlso DirectCast(item, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (item) Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 ' A label whose lookup throws keeps its Thai caption.
                 Try
                     DirectCast(item, TextBox).Value = ConfigReport.Label_Text(DirectCast(item, TextBox))

@@ -44,7 +44,7 @@ Partial Public Class rpt_CompanyUsertypeEmproyee
             If TypeOf Item Is TextBox Then
 
                 ' Only "lbl" items are relabelled, so txt_ boxes keep their field bindings.
-                If DirectCast(Item, Telerik.Reporting.TextBox).Name.ToLower.StartsWith("lbl") Then
+                If Item.Name.ToLower.StartsWith("lbl") Then
 
                     ' A failed lookup leaves the designer heading in place.
                     Try

@@ -86,7 +86,7 @@ Public Class rpt_Master
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
         For Each item In x.Items
             ' ToLower lets the upper-case LBL1 to LBL4 names match "lbl".
-            If TypeOf item Is TextBox AndAlso DirectCast(item, TextBox).Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
                     ' A failed lookup leaves the designer's label text in place.
                     DirectCast(item, TextBox).Value = ConfigReport.Label_Text(DirectCast(item, TextBox))
