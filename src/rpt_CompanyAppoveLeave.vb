@@ -89,12 +89,12 @@ Partial Public Class rpt_CompanyAppoveLeave
     End Sub
 
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each i As Telerik.Reporting.ReportItemBase In x.Items
+        For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only text boxes whose names start with "lbl" get translated. A failed lookup leaves
             ' the designer text in place.
-            If TypeOf (i) Is Telerik.Reporting.TextBox AndAlso i.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (item) Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    DirectCast(i, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(i, Telerik.Reporting.TextBox))
+                    DirectCast(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
                 End Try
 

@@ -77,12 +77,12 @@ Partial Public Class rpt_CompanyAppoveTraining
         End If
     End Sub
     Private Sub SetLabel(x As ReportItemBase)
-        For Each Irow As ReportItemBase In x.Items
+        For Each item As ReportItemBase In x.Items
             ' Only direct children whose name starts with "lbl" are relabelled. Data-bound boxes
             ' keep their field values.
-            If TypeOf Irow Is TextBox AndAlso Irow.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    CType(Irow, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(Irow, Telerik.Reporting.TextBox))
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try

@@ -103,12 +103,12 @@ Partial Public Class rpt_CompanyApproveWelfare
         End If
     End Sub
     Private Sub SetLabel(ByVal x As ReportItemBase)
-        For Each a As ReportItemBase In x.Items
+        For Each item As ReportItemBase In x.Items
             ' Only text boxes named "lbl…" get translated text. Data-bound boxes keep their field
             ' expressions.
-            If TypeOf a Is TextBox AndAlso a.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    DirectCast(a, TextBox).Value = ConfigReport.Label_Text(DirectCast(a, TextBox))
+                    DirectCast(item, TextBox).Value = ConfigReport.Label_Text(DirectCast(item, TextBox))
                 Catch ex As Exception
                 End Try
 

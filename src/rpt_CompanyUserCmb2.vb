@@ -22,11 +22,11 @@ Partial Public Class rpt_CompanyUserCmb2
         Me.lbl_Cmb2NameT.Value = ConfigReport.Cmb2Name
     End Sub
     Private Sub SetLabel(x As Telerik.Reporting.ReportItemBase)
-        For Each v As Telerik.Reporting.ReportItemBase In x.Items
+        For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only text boxes whose names start with "lbl", in any case, get translated.
-            If TypeOf v Is Telerik.Reporting.TextBox AndAlso v.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    CType(v, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(v, Telerik.Reporting.TextBox))
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try

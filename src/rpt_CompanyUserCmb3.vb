@@ -26,12 +26,12 @@ Partial Public Class rpt_CompanyUserCmb3
     End Sub
 
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each e In x.Items
+        For Each item In x.Items
             ' Only text boxes named "lbl..." (any case) are translated; bound fields keep their
             ' values.
-            If TypeOf e Is Telerik.Reporting.TextBox AndAlso e.Name.ToLower().StartsWith("lbl") Then
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower().StartsWith("lbl") Then
                 Try
-                    DirectCast(e, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(e)
+                    DirectCast(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(item)
                 Catch ex As Exception
                 End Try
             End If

@@ -32,13 +32,13 @@ Public Class rpt_CompanyUserCmb6
         lbl_Cmb6NameT.Value = ConfigReport.Cmb6Name
     End Sub
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each i As Telerik.Reporting.ReportItemBase In x.Items
+        For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only direct TextBox children whose names start with "lbl" get translated; data
             ' fields and the checkbox keep their values.
-            If TypeOf i Is Telerik.Reporting.TextBox AndAlso i.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 ' A label whose lookup throws keeps its designer text.
                 Try
-                    CType(i, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(i, Telerik.Reporting.TextBox))
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try

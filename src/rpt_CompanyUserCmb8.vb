@@ -36,13 +36,13 @@ Public Class rpt_CompanyUserCmb8
     End Sub
 
     Private Sub SetLabel(x As ReportItemBase)
-        For Each lbl As ReportItemBase In x.Items
+        For Each item As ReportItemBase In x.Items
             ' Only text boxes named "lbl..." are translated; data fields named "txt_" keep their
             ' bindings.
-            If TypeOf (lbl) Is TextBox AndAlso lbl.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (item) Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
                     ' If the lookup throws, the label keeps its designer text.
-                    CType(lbl, TextBox).Value = ConfigReport.Label_Text(CType(lbl, TextBox))
+                    CType(item, TextBox).Value = ConfigReport.Label_Text(CType(item, TextBox))
                 Catch ex As Exception
 
                 End Try

@@ -33,10 +33,10 @@ Public Partial Class rpt_CompanyUserCmb9
 
 
     Private Sub SetLabel(x As ReportItemBase)
-        For Each a In x.Items
-            If TypeOf a Is Telerik.Reporting.TextBox AndAlso a.Name.ToLower.StartsWith("lbl") Then
+        For Each item In x.Items
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    CType(a, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(a, Telerik.Reporting.TextBox))
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try

@@ -151,14 +151,14 @@ Public Class rpt_CompanyUserMaster
     Private Sub SetLabel(ByVal x As ReportItemBase)
 
         ' Only direct children of the section are visited.
-        For Each y As ReportItemBase In x.Items
+        For Each item As ReportItemBase In x.Items
 
             ' Only "lbl" text boxes are translated, so data fields like txt_Master keep their
             ' bindings.
-            If TypeOf y Is TextBox AndAlso y.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 ' If a lookup throws, that label keeps its designer text.
                 Try
-                    CType(y, TextBox).Value = ConfigReport.Label_Text(CType(y, TextBox))
+                    CType(item, TextBox).Value = ConfigReport.Label_Text(CType(item, TextBox))
                 Catch ex As Exception
 
                 End Try

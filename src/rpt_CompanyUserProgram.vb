@@ -28,11 +28,11 @@ Public Partial Class rpt_CompanyUserProgram
         End If
     End Sub
         Private Sub SetLabel(x As ReportItemBase)
-            For Each c As ReportItemBase In x.Items
-                If TypeOf c Is TextBox AndAlso c.Name.ToLower().StartsWith("lbl") Then
+            For Each item As ReportItemBase In x.Items
+                If TypeOf item Is TextBox AndAlso item.Name.ToLower().StartsWith("lbl") Then
                     ' A failed lookup leaves the label's designer text.
                     Try
-                        CType(c, TextBox).Value = ConfigReport.Label_Text(CType(c, TextBox))
+                        CType(item, TextBox).Value = ConfigReport.Label_Text(CType(item, TextBox))
                     Catch ex As Exception
 
                     End Try

@@ -21,12 +21,12 @@ Public Class rpt_CompanyUserSystemConfigPayrollReport
         End If
     End Sub
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each c As Telerik.Reporting.ReportItemBase In x.Items
+        For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only direct children named "lbl…" are relabelled; nested items are not visited. If
             ' Label_Text throws, the designer text stays.
-            If TypeOf c Is Telerik.Reporting.TextBox AndAlso c.Name.ToLower.StartsWith("lbl") = True Then
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") = True Then
                 Try
-                    DirectCast(c, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(c, Telerik.Reporting.TextBox))
+                    DirectCast(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
                 End Try
 

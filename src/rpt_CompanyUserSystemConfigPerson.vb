@@ -26,11 +26,11 @@ Partial Public Class rpt_CompanyUserSystemConfigPerson
     End Sub
 
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each tb In x.Items
-            If TypeOf (tb) Is Telerik.Reporting.TextBox AndAlso tb.Name.ToLower.StartsWith("lbl") Then
+        For Each item In x.Items
+            If TypeOf (item) Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 ' A failed lookup keeps the designer text.
                 Try
-                    CType(tb, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(tb)
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(item)
                 Catch ex As Exception
                 End Try
             End If

@@ -20,16 +20,16 @@ Public Class rpt_CompanyUserSystemConfigPersonReport
     Private Sub SetLabel(x As Telerik.Reporting.ReportItemBase)
 
         ' Only the section's direct children are visited.
-        For Each c As Telerik.Reporting.ReportItemBase In x.Items
+        For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only text boxes whose names start with "lbl", in any case, are relabelled.
             ' Data-bound "txt" boxes keep their field expressions.
-            If (TypeOf c Is Telerik.Reporting.TextBox) AndAlso c.Name.ToLower.StartsWith("lbl") Then
+            If (TypeOf item Is Telerik.Reporting.TextBox) AndAlso item.Name.ToLower.StartsWith("lbl") Then
 
 
                 Try
                     ' If the lookup fails, the error is ignored and the label keeps its designer
                     ' text.
-                    CType(c, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(c, Telerik.Reporting.TextBox))
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try

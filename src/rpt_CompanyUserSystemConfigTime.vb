@@ -283,13 +283,13 @@ Public Class rpt_CompanyUserSystemConfigTime
     ''' Visits only the section's direct children.
     ''' </summary>
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each items As Telerik.Reporting.ReportItemBase In x.Items
+        For Each item As Telerik.Reporting.ReportItemBase In x.Items
             ' Only TextBoxes whose names start with "lbl", in any case, are relabelled. The txt_
             ' boxes keep their field bindings.
-            If TypeOf (items) Is Telerik.Reporting.TextBox AndAlso items.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf (item) Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 ' If Label_Text throws, that heading keeps its designer text and the loop goes on.
                 Try
-                    DirectCast(items, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(items, Telerik.Reporting.TextBox))
+                    DirectCast(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(DirectCast(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
                 End Try
             End If
