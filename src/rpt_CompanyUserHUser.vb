@@ -36,10 +36,10 @@ Partial Public Class rpt_CompanyUserHUser
     ''' case, and a failed lookup leaves the designer text in place.
     ''' </summary>
     Private Sub SetLabel(ByVal x As Telerik.Reporting.ReportItemBase)
-        For Each xc In x.Items
-            If TypeOf xc Is Telerik.Reporting.TextBox AndAlso xc.Name.ToLower.StartsWith("lbl") Then
+        For Each item In x.Items
+            If TypeOf item Is Telerik.Reporting.TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    CType(xc, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(xc, Telerik.Reporting.TextBox))
+                    CType(item, Telerik.Reporting.TextBox).Value = ConfigReport.Label_Text(CType(item, Telerik.Reporting.TextBox))
                 Catch ex As Exception
 
                 End Try
@@ -54,88 +54,88 @@ Partial Public Class rpt_CompanyUserHUser
     ''' this report's ConfigReport. The same Id_user parameter object is added to all sixteen.
     ''' </summary>
     Private Sub rpt_CompanyUserHUser_ItemDataBinding(sender As Object, e As EventArgs) Handles MyBase.ItemDataBinding
-        Dim pram1 As New Telerik.Reporting.Parameter
-        Dim sb1 As New Rpt_CompanyUserProgram
+        Dim idUserParameter As New Telerik.Reporting.Parameter
+        Dim sb1 As New rpt_CompanyUserProgram
         sb1.ConfigReport = ConfigReport
         SubReport1.ReportSource = sb1
-        pram1.Name = "Id_user"
-        pram1.Value = "= Fields.Id_user"
-        SubReport1.Parameters.Add(pram1)
+        idUserParameter.Name = "Id_user"
+        idUserParameter.Value = "= Fields.Id_user"
+        SubReport1.Parameters.Add(idUserParameter)
 
-        Dim sb2 As New Rpt_CompanyUserCompany
+        Dim sb2 As New rpt_CompanyUserCompany
         sb2.ConfigReport = ConfigReport
         SubReport2.ReportSource = sb2
-        SubReport2.Parameters.Add(pram1)
+        SubReport2.Parameters.Add(idUserParameter)
 
-        Dim sb3 As New Rpt_CompanyUsertypeEmproyee
+        Dim sb3 As New rpt_CompanyUsertypeEmproyee
         sb3.ConfigReport = ConfigReport
         SubReport3.ReportSource = sb3
-        SubReport3.Parameters.Add(pram1)
+        SubReport3.Parameters.Add(idUserParameter)
 
-        Dim sb4 As New Rpt_CompanyUserLevelSee
+        Dim sb4 As New rpt_CompanyUserLevelSee
         sb4.ConfigReport = ConfigReport
         SubReport4.ReportSource = sb4
-        SubReport4.Parameters.Add(pram1)
+        SubReport4.Parameters.Add(idUserParameter)
 
-        Dim sb5 As New Rpt_CompanyUserCmb1
+        Dim sb5 As New rpt_CompanyUserCmb1
         sb5.ConfigReport = ConfigReport
         SubReport5.ReportSource = sb5
-        SubReport5.Parameters.Add(pram1)
+        SubReport5.Parameters.Add(idUserParameter)
 
-        Dim sb6 As New Rpt_CompanyUserCmb2
+        Dim sb6 As New rpt_CompanyUserCmb2
         sb6.ConfigReport = ConfigReport
         SubReport6.ReportSource = sb6
-        SubReport6.Parameters.Add(pram1)
+        SubReport6.Parameters.Add(idUserParameter)
 
-        Dim sb7 As New Rpt_CompanyUserCmb3
+        Dim sb7 As New rpt_CompanyUserCmb3
         sb7.ConfigReport = ConfigReport
         SubReport7.ReportSource = sb7
-        SubReport7.Parameters.Add(pram1)
+        SubReport7.Parameters.Add(idUserParameter)
 
-        Dim sb8 As New Rpt_CompanyUserCmb4
+        Dim sb8 As New rpt_CompanyUserCmb4
         sb8.ConfigReport = ConfigReport
         SubReport8.ReportSource = sb8
-        SubReport8.Parameters.Add(pram1)
+        SubReport8.Parameters.Add(idUserParameter)
 
-        Dim sb9 As New Rpt_CompanyUserCmb5
+        Dim sb9 As New rpt_CompanyUserCmb5
         sb9.ConfigReport = ConfigReport
         SubReport9.ReportSource = sb9
-        SubReport9.Parameters.Add(pram1)
+        SubReport9.Parameters.Add(idUserParameter)
 
-        Dim sb10 As New Rpt_CompanyUserCmb6
+        Dim sb10 As New rpt_CompanyUserCmb6
         sb10.ConfigReport = ConfigReport
         SubReport10.ReportSource = sb10
-        SubReport10.Parameters.Add(pram1)
+        SubReport10.Parameters.Add(idUserParameter)
 
-        Dim sb11 As New Rpt_CompanyUserCmb7
+        Dim sb11 As New rpt_CompanyUserCmb7
         sb11.ConfigReport = ConfigReport
         SubReport11.ReportSource = sb11
-        SubReport11.Parameters.Add(pram1)
+        SubReport11.Parameters.Add(idUserParameter)
 
-        Dim sb12 As New Rpt_CompanyUserCmb8
+        Dim sb12 As New rpt_CompanyUserCmb8
         sb12.ConfigReport = ConfigReport
         SubReport12.ReportSource = sb12
-        SubReport12.Parameters.Add(pram1)
+        SubReport12.Parameters.Add(idUserParameter)
 
-        Dim sb13 As New Rpt_CompanyUserCmb9
+        Dim sb13 As New rpt_CompanyUserCmb9
         sb13.ConfigReport = ConfigReport
         SubReport13.ReportSource = sb13
-        SubReport13.Parameters.Add(pram1)
+        SubReport13.Parameters.Add(idUserParameter)
 
-        Dim sb14 As New Rpt_CompanyUserCmb10
+        Dim sb14 As New rpt_CompanyUserCmb10
         sb14.ConfigReport = ConfigReport
         SubReport14.ReportSource = sb14
-        SubReport14.Parameters.Add(pram1)
+        SubReport14.Parameters.Add(idUserParameter)
 
-        Dim sb15 As New Rpt_CompanyUserEmployee
+        Dim sb15 As New rpt_CompanyUserEmployee
         sb15.ConfigReport = ConfigReport
         SubReport15.ReportSource = sb15
-        SubReport15.Parameters.Add(pram1)
+        SubReport15.Parameters.Add(idUserParameter)
 
-        Dim sb16 As New Rpt_CompanyUserMaster
+        Dim sb16 As New rpt_CompanyUserMaster
         sb16.ConfigReport = ConfigReport
         SubReport16.ReportSource = sb16
-        SubReport16.Parameters.Add(pram1)
+        SubReport16.Parameters.Add(idUserParameter)
 
         ShowGroupReport()
         ' Set during ItemDataBinding, before the data source is read, so the designer's connection

@@ -19,53 +19,53 @@ Partial Public Class rpt_CompanyUserSystemConfig
         SetLabel(detail)
     End Sub
     Private Sub SetLabel(ByVal x As ReportItemBase)
-        For Each y As ReportItemBase In x.Items
+        For Each item As ReportItemBase In x.Items
             ' Only TextBoxes whose names start with "lbl" are relabelled. If Label_Text fails, the
             ' designer text is kept.
-            If TypeOf y Is TextBox AndAlso y.Name.ToLower.StartsWith("lbl") Then
+            If TypeOf item Is TextBox AndAlso item.Name.ToLower.StartsWith("lbl") Then
                 Try
-                    CType(y, TextBox).Value = ConfigReport.Label_Text(CType(y, TextBox))
+                    CType(item, TextBox).Value = ConfigReport.Label_Text(CType(item, TextBox))
                 Catch ex As Exception
                 End Try
             End If
         Next
     End Sub
     Private Sub rpt_CompanyUserSystemConfig_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
-        Dim Subitem1 As New rpt_CompanyUserSystemConfigPerson
+        Dim subitem1 As New rpt_CompanyUserSystemConfigPerson
         ' All six subreports share this ConfigReport, so they use the same connection and language
         ' as the parent.
-        Subitem1.ConfigReport = ConfigReport
-        Me.SubReport1.ReportSource = Subitem1
-        Dim para1 As New Telerik.Reporting.Parameter
-        para1.Name = "Id_user"
-        para1.Value = "= Fields.Id_user"
+        subitem1.ConfigReport = ConfigReport
+        Me.SubReport1.ReportSource = subitem1
+        Dim idUserParameter As New Telerik.Reporting.Parameter
+        idUserParameter.Name = "Id_user"
+        idUserParameter.Value = "= Fields.Id_user"
         ' Evaluated for each detail row, so every subreport gets the current user's Id_user. The
         ' same parameter object is added to all six subreports.
-        Me.SubReport1.Parameters.Add(para1)
+        Me.SubReport1.Parameters.Add(idUserParameter)
         Dim subitem2 As New rpt_CompanyUserSystemConfigPersonReport
         subitem2.ConfigReport = ConfigReport
         Me.SubReport2.ReportSource = subitem2
-        Me.SubReport2.Parameters.Add(para1)
+        Me.SubReport2.Parameters.Add(idUserParameter)
 
         Dim subitem3 As New rpt_CompanyUserSystemConfigTime
         subitem3.ConfigReport = ConfigReport
         Me.SubReport3.ReportSource = subitem3
-        Me.SubReport3.Parameters.Add(para1)
+        Me.SubReport3.Parameters.Add(idUserParameter)
 
         Dim subitem4 As New rpt_CompanyUserSystemConfigTimeReport
         subitem4.ConfigReport = ConfigReport
         Me.SubReport4.ReportSource = subitem4
-        Me.SubReport4.Parameters.Add(para1)
+        Me.SubReport4.Parameters.Add(idUserParameter)
 
         Dim subitem5 As New rpt_CompanyUserSystemConfigPayroll
         subitem5.ConfigReport = ConfigReport
         Me.SubReport5.ReportSource = subitem5
-        Me.SubReport5.Parameters.Add(para1)
+        Me.SubReport5.Parameters.Add(idUserParameter)
 
         Dim subitem6 As New rpt_CompanyUserSystemConfigPayrollReport
         subitem6.ConfigReport = ConfigReport
         Me.SubReport6.ReportSource = subitem6
-        Me.SubReport6.Parameters.Add(para1)
+        Me.SubReport6.Parameters.Add(idUserParameter)
 
         ShowGroupReport()
         ' Replaces the designer connection string at bind time. DataSource must still be
