@@ -52,7 +52,7 @@ Partial Public Class rpt_CompanyAppoveLeave
 
     End Sub
 
-    Private Sub rpt_Person_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_CompanyAppoveLeave_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
         ' The data source connection is replaced on every binding, so the designer's connection
         ' string is not used at run time.
         DataSource.ConnectionString = ConfigReport.SQL_Connection

@@ -52,7 +52,7 @@ Partial Public Class rpt_CompanyAppoveOT
         End If
     End Sub
 
-    Private Sub rpt_Person_ItemDataBinding(sender As System.Object, e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_CompanyAppoveOT_ItemDataBinding(sender As System.Object, e As System.EventArgs) Handles Me.ItemDataBinding
         ' The connection string must be set here, before the data source is queried.
         Me.DataSource.ConnectionString = ConfigReport.SQL_Connection
         Me.Txt_CompanyName.Value = ConfigReport.LoadCompanyName

@@ -40,7 +40,7 @@ Partial Public Class rpt_CompanyAppoveTraining
         End If
     End Sub
 
-    Private Sub rpt_Person_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_CompanyAppoveTraining_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
         DataSource.ConnectionString = ConfigReport.SQL_Connection
         'Config Connection
         Txt_CompanyName.Value = ConfigReport.LoadCompanyName()

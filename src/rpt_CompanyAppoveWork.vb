@@ -59,7 +59,7 @@ Public Class rpt_CompanyAppoveWork
     End Sub
 
 
-    Private Sub rpt_Person_ItemDataBinding(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_CompanyAppoveWork_ItemDataBinding(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
 
         ' Set before data binds so the query runs on ConfigReport's connection, not the one in
         ' InitializeComponent.

@@ -59,7 +59,7 @@ Partial Public Class rpt_CompanyApproveWelfare
     ''' <summary>
     ''' The public flags and GroupNameTree are read here, so set them before the report is rendered.
     ''' </summary>
-    Private Sub rpt_Person_ItemDataBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_CompanyApproveWelfare_ItemDataBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
         '//////////////โหลดค่าโปรแกรมทั่วไป
         'Set ข้อมูลของ Report
         DataSource.ConnectionString = ConfigReport.SQL_Connection 'เลือกใช้ SQL ตัวไหน 1 หรือ 2

@@ -89,7 +89,7 @@ Public Class rpt_CompanyUserLog
     ''' <summary>
     ''' Runs before data is bound, so the connection and grouping changes take effect for this run.
     ''' </summary>
-    Private Sub rpt_Person_ItemDataBinding(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.ItemDataBinding
+    Private Sub rpt_CompanyUserLog_ItemDataBinding(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.ItemDataBinding
         ' Replaces the design-time connection on SqlDataSource1 before any query is sent.
         DataSource.ConnectionString = ConfigReport.SQL_Connection
         ShowGroupReport()

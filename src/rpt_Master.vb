@@ -42,7 +42,7 @@ Public Class rpt_Master
 
     End Sub
 
-    Private Sub rpt_Person_ItemDataBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_Master_ItemDataBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
         ' Replaces the designer connection string before any data is read.
         Me.DataSource.ConnectionString = ConfigReport.SQL_Connection
         'กำหนดข้อมูลเกี่ยวกับบริษัท 
